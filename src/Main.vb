@@ -1,0 +1,3 @@
+Public Class Main
+    Inherits System.Windows.Forms.Form
+End Class
